@@ -1,0 +1,96 @@
+Public Class Form4
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "بحث بكود :" + FrmMain.TextBoxX1.Text
+        '################################################  autocomplete1.cos
+        Dim objReader2 As New System.IO.StreamReader(Application.StartupPath & "\data\autocomlete1.Cob")
+        Dim sLine2 As String
+        Dim ssLine = objReader2.ReadLine()
+        sLine2 = ssLine
+        Do Until ssLine Is Nothing
+            Console.WriteLine(ssLine)
+            ssLine = objReader2.ReadLine
+            ' In VB, comparing a string to Nothing treats Nothing as "", so blank lines are
+            ' skipped as well.
+            If ssLine <> Nothing Then
+                TxtSearchTerm.Items.Add(ssLine)
+            End If
+
+        Loop
+        objReader2.Close()
+        '################################################  /autocomplete1.cos
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+        FrmMain.Show()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        If TxtSearchTerm.Text = "" Then Exit Sub
+        TxtSearchTerm.Items.Add(TxtSearchTerm.Text)
+        Dim st As String
+        ' CreateText overwrites the file, so the whole file is read and written back with the new
+        ' word added. Repeated words are stored again each time.
+        st = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\data\autocomlete1.Cob")
+        WriteTextToFile(Application.StartupPath & "\data\autocomlete1.Cob", st & vbCrLf & TxtSearchTerm.Text)
+
+
+        Dim co As CompareMethod
+        If ChkMatchCase.Checked Then co = CompareMethod.Binary Else co = CompareMethod.Text
+
+        ' InStr is 1-based and returns 0 when there is no match, while Select is 0-based. For
+        ' example, a match at the first character gives 1, which selects from 0.
+        Dim index As Integer = InStr(1, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, co)
+        If index = 0 Then
+            MessageBox.Show("" & TxtSearchTerm.Text.ToString & "لم يتم العثور على", "لا توجد نتيجة", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+            Exit Sub
+        End If
+
+        FrmMain.RtbDoc.Select(index - 1, TxtSearchTerm.Text.Length)
+        FrmMain.RtbDoc.ScrollToCaret()
+        FrmMain.Focus()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' SelectionStart is 0-based, so +1 gives the current match's InStr position and +1 more
+        ' starts past it. Without this the same match would be found again. For example, selection
+        ' 4 means the search starts at 6.
+        Dim index As Integer = FrmMain.RtbDoc.SelectionStart + 2
+        Dim co As CompareMethod
+        If ChkMatchCase.Checked Then co = CompareMethod.Binary Else co = CompareMethod.Text
+        index = InStr(index, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, co)
+
+        If index = 0 Then
+            MessageBox.Show("" & TxtSearchTerm.Text.ToString & "لم يتم العثور على", "لا توجد نتيجة", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+
+        FrmMain.RtbDoc.Select(index - 1, TxtSearchTerm.Text.Length)
+        FrmMain.RtbDoc.ScrollToCaret()
+        FrmMain.Focus()
+    End Sub
+    '############################################ funct wrtfile
+    Sub WriteTextToFile(Filename As String, Text As String)
+        Try
+            Dim oWrite As System.IO.StreamWriter
+            oWrite = System.IO.File.CreateText(Filename)
+            oWrite.Write(Text)
+            oWrite.Close()
+        Catch Exp As Exception
+            MsgBox(Exp.Message)
+        End Try
+    End Sub
+    '!############################################ funct wrtfile
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        WriteTextToFile(Application.StartupPath & "\data\autocomlete1.Cob", "")
+        TxtSearchTerm.Items.Clear()
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Polling keeps the clear icon enabled only while there are suggestions to clear.
+        If TxtSearchTerm.Items.Count > 0 Then PictureBox1.Enabled = True Else : PictureBox1.Enabled = False
+    End Sub
+
+End Class
