@@ -81,6 +81,10 @@ Public Class Form5
         MsgBox("تم النسخ")
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
     ''' <summary>
     ''' Double quotes in each line are doubled so the emitted literal stays valid VB.
     ''' addNewLineSymbole appends a CrLf to every line.
