@@ -56,8 +56,8 @@ Public Class Form4
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' SelectionStart is 0-based, so +1 gives the current match's InStr position and +1 more
         ' starts past it. Without this the same match would be found again. For example, selection
-        ' 4 means the search starts at 6.
-        Dim index As Integer = FrmMain.RtbDoc.SelectionStart + 2
+        ' 4 means the search starts at 6. With nothing selected the search starts at the caret.
+        Dim index As Integer = FrmMain.RtbDoc.SelectionStart + If(FrmMain.RtbDoc.SelectionLength > 0, 2, 1)
         Dim co As CompareMethod
         If ChkMatchCase.Checked Then co = CompareMethod.Binary Else co = CompareMethod.Text
         index = InStr(index, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, co)

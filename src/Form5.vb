@@ -56,7 +56,7 @@ Public Class Form5
         kod1 = convertToVBCode(TextBox2.Lines, False, True)
         ' The title is placed between two copies of the text read from data\showme.p2h. The file
         ' is read on every click, and a missing file raises an exception.
-        kod2 = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & cod2 & TextBox1.Text & cod2 & ")"
+        kod2 = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & cod2 & TextBox1.Text.Replace("""", """""") & cod2 & ")"
         card = kod1 & vbCr & kod2
         RichTextBox1.Text = card
     End Sub
@@ -74,7 +74,7 @@ Public Class Form5
         cod1 = TextBox2.Text
         cod2 = My.Computer.FileSystem.ReadAllText("data\showme.p2h")
         kod1 = convertToVBCode(TextBox2.Lines, False, True)
-        kod2 = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & cod2 & TextBox1.Text & cod2 & ")"
+        kod2 = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & cod2 & TextBox1.Text.Replace("""", """""") & cod2 & ")"
         card = kod1 & vbCr & kod2
         RichTextBox1.Text = card
         My.Computer.Clipboard.SetText(RichTextBox1.Text)

@@ -35,11 +35,14 @@ Public Class Form6
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If BS.Position = -1 Then Exit Sub
         Try
 
             cmd.Connection = conn
@@ -88,7 +91,7 @@ Public Class Form6
             End With
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         FrmMain.ListBox1.DataSource = Nothing
         FrmMain.ListBox1.DisplayMember = ""
@@ -117,6 +120,7 @@ Public Class Form6
 
         ' The favourite is read here, before BS is bound to ds, because after that point
         ' BS.Position indexes the snippets instead.
+        If BS.Position = -1 Then Exit Sub
         b = ds1.Tables("fev").Rows(BS.Position)("fev").ToString
 
         Try
@@ -136,6 +140,8 @@ Public Class Form6
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
         Me.Close()
     End Sub

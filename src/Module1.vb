@@ -47,6 +47,8 @@ Module Module1
             Return count
         Catch oleex As OleDbException
             FrmMain.ToolStripStatusLabel1.Text = oleex.Message
+        Finally
+            cn.Close()
         End Try
 
     End Function
@@ -69,12 +71,15 @@ Module Module1
     End Sub
 
     Sub WriteTextToFile(ByVal Filename As String, ByVal Text As String)
-        On Error Resume Next
+        On Error GoTo Failed
         Dim FileWriter As IO.StreamWriter
         ' CreateText replaces any file that already exists.
         FileWriter = IO.File.CreateText(Filename)
         FileWriter.Write(Text)
         FileWriter.Close()
+        Exit Sub
+Failed:
+        MsgBox(Err.Description)
     End Sub
 
 End Module

@@ -68,17 +68,24 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Friend Function Bound() As SqliteCommand
+        ' Binds the command to its connection for one call into the engine and unbinds it after,
+        ' which frees its prepared statements: SQLite keeps a closed connection's file open while
+        ' they live, Jet doesn't.
+        Friend Function Run(Of T)(ByVal work As Func(Of SqliteCommand, T)) As T
             Engine.Connection = Connection.Engine
-            Return Engine
+            Try
+                Return OleDbException.Run(Function() work(Engine))
+            Finally
+                Engine.Connection = Nothing
+            End Try
         End Function
 
         Public Function ExecuteScalar() As Object
-            Return OleDbException.Run(Function() Bound().ExecuteScalar())
+            Return Run(Function(command) command.ExecuteScalar())
         End Function
 
         Public Function ExecuteNonQuery() As Integer
-            Return OleDbException.Run(Function() Bound().ExecuteNonQuery())
+            Return Run(Function(command) command.ExecuteNonQuery())
         End Function
     End Class
 
@@ -93,9 +100,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal tableName As String) As Integer
-            Using adapter As New SqliteDataAdapter(SelectCommand.Bound())
-                Return OleDbException.Run(Function() adapter.Fill(dataSet, tableName))
-            End Using
+            Return SelectCommand.Run(Function(command) New SqliteDataAdapter(command).Fill(dataSet, tableName))
         End Function
 
         Public Sub Dispose()

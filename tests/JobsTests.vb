@@ -178,13 +178,17 @@ Public Class JobsTests
         Assert.Equal({"بنـــك الأكــــــــواد support@mail.example"}, Answering(AddressOf Forms.Form6.Button1.PerformClick))
         Assert.Equal(1, Forms.Form6.ListBox1.Items.Count)
         Assert.Equal({"msg box"}, Favourites())
+        Answering(AddressOf Forms.Form6.Button1.PerformClick)
+        Assert.Empty(Answering(AddressOf Forms.Form6.Button1.PerformClick))
     End Sub
 
     <Fact>
     Sub Form6ShowsAFavouriteInTheMainWindow()
-        Execute("INSERT INTO fev (fev) VALUES ('msg box'), ('read file')")
         Dim main = Forms.FrmMain
         main.Show()
+        Favourites()
+        Forms.Form6.Button3.PerformClick()
+        Execute("INSERT INTO fev (fev) VALUES ('msg box'), ('read file')")
         Dim list = Favourites()
         Forms.Form6.ListBox1.SelectedIndex = list.IndexOf("read file")
         Forms.Form6.Button3.PerformClick()
