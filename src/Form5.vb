@@ -7,11 +7,11 @@ Public Class Form5
     ''' </summary>
     Public Function getico() As String
         If ico1.Checked = True Then
-            Return 64
+            Return MsgBoxStyle.Information
         ElseIf ico2.Checked = True Then
-            Return 48
+            Return MsgBoxStyle.Exclamation
         Else
-            Return 16
+            Return MsgBoxStyle.Critical
         End If
     End Function
 
@@ -22,13 +22,13 @@ Public Class Form5
     Public Function gets() As String
         Dim style As String
         If s1.Checked = True Then
-            style = 3
+            style = MsgBoxStyle.YesNoCancel
         ElseIf s2.Checked = True Then
-            style = 4
+            style = MsgBoxStyle.YesNo
         ElseIf s3.Checked = True Then
-            style = 0
+            style = MsgBoxStyle.OkOnly
         ElseIf s4.Checked = True Then
-            style = 5
+            style = MsgBoxStyle.RetryCancel
         End If
         Return style
     End Function
@@ -40,7 +40,7 @@ Public Class Form5
     Public Function getright() As String
         Dim align As String
         If rl.Checked = True Then
-            align = 524288
+            align = MsgBoxStyle.MsgBoxRight
         Else
             TextBox2.RightToLeft = RightToLeft.No
             align = 0
@@ -50,33 +50,26 @@ Public Class Form5
     End Function
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim cod2, cod1, kod1, kod2, card, enter As String
-        cod1 = TextBox2.Text
-        cod2 = My.Computer.FileSystem.ReadAllText("data\showme.p2h")
-        kod1 = convertToVBCode(TextBox2.Lines, False, True)
+        Dim quote, msgCode, msgBoxCode As String
+        quote = My.Computer.FileSystem.ReadAllText("data\showme.p2h")
+        msgCode = convertToVBCode(TextBox2.Lines, False, True)
         ' The title is placed between two copies of the text read from data\showme.p2h. The file
         ' is read on every click, and a missing file raises an exception.
-        kod2 = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & cod2 & TextBox1.Text.Replace("""", """""") & cod2 & ")"
-        card = kod1 & vbCr & kod2
-        RichTextBox1.Text = card
+        msgBoxCode = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & quote & TextBox1.Text.Replace("""", """""") & quote & ")"
+        RichTextBox1.Text = msgCode & vbCr & msgBoxCode
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim msgb, msga, msgtxt, kom As String
-        msgb = TextBox1.Text
-        msga = TextBox2.Text
         ' The style strings are converted to numbers and Or-ed, e.g. 524288 Or 4 Or 64 = 524356.
-        MsgBox(msga, getright() Or gets() Or getico(), msgb)
+        MsgBox(TextBox2.Text, getright() Or gets() Or getico(), TextBox1.Text)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim cod2, cod1, kod1, kod2, card, enter As String
-        cod1 = TextBox2.Text
-        cod2 = My.Computer.FileSystem.ReadAllText("data\showme.p2h")
-        kod1 = convertToVBCode(TextBox2.Lines, False, True)
-        kod2 = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & cod2 & TextBox1.Text.Replace("""", """""") & cod2 & ")"
-        card = kod1 & vbCr & kod2
-        RichTextBox1.Text = card
+        Dim quote, msgCode, msgBoxCode As String
+        quote = My.Computer.FileSystem.ReadAllText("data\showme.p2h")
+        msgCode = convertToVBCode(TextBox2.Lines, False, True)
+        msgBoxCode = "msgbox(msg," & getright() & " or " & gets() & " or " & getico() & "," & quote & TextBox1.Text.Replace("""", """""") & quote & ")"
+        RichTextBox1.Text = msgCode & vbCr & msgBoxCode
         My.Computer.Clipboard.SetText(RichTextBox1.Text)
         MsgBox("تم النسخ")
     End Sub
@@ -96,13 +89,13 @@ Public Class Form5
                        ControlChars.CrLf)
             For Each line As String In lines
                 str.Append(String.Format("msg.Append (""{0}""{1}) {2}", line.Replace("""", """"""), _
-                                         CStr(IIf(addNewLineSymbole, " & ControlChars.CrLf ", "")), ControlChars.CrLf))
+                                         IIf(addNewLineSymbole, " & ControlChars.CrLf ", ""), ControlChars.CrLf))
             Next line
         Else
             str.Append("Dim msg As String = """"" & ControlChars.CrLf & ControlChars.CrLf)
             For Each line As String In lines
                 str.Append(String.Format("msg &= ""{0}""{1} {2}", line.Replace("""", """"""), _
-                                         CStr(IIf(addNewLineSymbole, " & ControlChars.CrLf ", "")), ControlChars.CrLf))
+                                         IIf(addNewLineSymbole, " & ControlChars.CrLf ", ""), ControlChars.CrLf))
             Next line
         End If
         Return str.ToString
