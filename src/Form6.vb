@@ -82,9 +82,9 @@ Public Class Form6
                 .TextBoxX1.Text = ds.Tables("data").Rows(BS.Position)("name").ToString
 
                 .TextBoxX2.Text = ds.Tables("data").Rows(BS.Position)("tool").ToString
-                Dim num As String = ds.Tables("data").Rows(BS.Position)("code").ToString
+                Dim code As String = ds.Tables("data").Rows(BS.Position)("code").ToString
                 ' The "code" column is loaded as RTF markup, not as plain text.
-                .RtbDoc.Rtf = num
+                .RtbDoc.Rtf = code
                 .TextBoxX3.Text = ds.Tables("data").Rows(BS.Position)("part").ToString
                 .Label1.Text = ds.Tables("data").Rows(BS.Position)("id").ToString
 
@@ -99,15 +99,15 @@ Public Class Form6
         FrmMain.Show()
     End Sub
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Dim haha As String = ""
-        haha &= "المفضلة خصصت لأضافة أكوادك المفضلة" & vbCrLf
-        haha &= "___________________________" & vbCrLf
-        haha &= "أولاً : لأضافة كود كليك يمين على محرر الكود وقم بالأضافة" & vbCrLf
-        haha &= "ثانيا : لأستعراض المفضلة >>أضافات>> المفضلة" & vbCrLf
-        haha &= "ثالثا : لحذف عنصر من المفضلة حدده وقم بحذفه" & vbCrLf
-        haha &= "رابعا : للعرض العنصر أنقر عليه ثم أضغط عرض" & vbCrLf
-        haha &= "لأي أستفسار قم بالأتصال بنا عن طريق الأيميل" & vbCrLf
-        MsgBox(haha, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, "المفضلة | مساعدة|  ")
+        Dim helpText As String = ""
+        helpText &= "المفضلة خصصت لأضافة أكوادك المفضلة" & vbCrLf
+        helpText &= "___________________________" & vbCrLf
+        helpText &= "أولاً : لأضافة كود كليك يمين على محرر الكود وقم بالأضافة" & vbCrLf
+        helpText &= "ثانيا : لأستعراض المفضلة >>أضافات>> المفضلة" & vbCrLf
+        helpText &= "ثالثا : لحذف عنصر من المفضلة حدده وقم بحذفه" & vbCrLf
+        helpText &= "رابعا : للعرض العنصر أنقر عليه ثم أضغط عرض" & vbCrLf
+        helpText &= "لأي أستفسار قم بالأتصال بنا عن طريق الأيميل" & vbCrLf
+        MsgBox(helpText, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, "المفضلة | مساعدة|  ")
 
     End Sub
 
@@ -116,12 +116,12 @@ Public Class Form6
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim b As String
+        Dim favourite As String
 
         ' The favourite is read here, before BS is bound to ds, because after that point
         ' BS.Position indexes the snippets instead.
         If BS.Position = -1 Then Exit Sub
-        b = ds1.Tables("fev").Rows(BS.Position)("fev").ToString
+        favourite = ds1.Tables("fev").Rows(BS.Position)("fev").ToString
 
         Try
             conn.Open()
@@ -129,7 +129,7 @@ Public Class Form6
             adapt = New OleDbDataAdapter(sqlQuery, conn)
             ' The % wildcards match any name that contains the favourite, so more than one row can
             ' match.
-            adapt.SelectCommand.Parameters.AddWithValue("@name", "%" & b & "%")
+            adapt.SelectCommand.Parameters.AddWithValue("@name", "%" & favourite & "%")
             ds.Clear()
             adapt.Fill(ds, "data")
             BS.DataSource = ds
