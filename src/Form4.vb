@@ -2,21 +2,19 @@ Public Class Form4
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "بحث بكود :" + FrmMain.TextBoxX1.Text
         '################################################  autocomplete1.cos
-        Dim objReader2 As New System.IO.StreamReader(Application.StartupPath & "\data\autocomlete1.Cob")
-        Dim sLine2 As String
-        Dim ssLine = objReader2.ReadLine()
-        sLine2 = ssLine
-        Do Until ssLine Is Nothing
-            Console.WriteLine(ssLine)
-            ssLine = objReader2.ReadLine
+        Dim objReader As New System.IO.StreamReader(Application.StartupPath & "\data\autocomlete1.Cob")
+        Dim sLine = objReader.ReadLine()
+        Do Until sLine Is Nothing
+            Console.WriteLine(sLine)
+            sLine = objReader.ReadLine
             ' In VB, comparing a string to Nothing treats Nothing as "", so blank lines are
             ' skipped as well.
-            If ssLine <> Nothing Then
-                TxtSearchTerm.Items.Add(ssLine)
+            If sLine <> Nothing Then
+                TxtSearchTerm.Items.Add(sLine)
             End If
 
         Loop
-        objReader2.Close()
+        objReader.Close()
         '################################################  /autocomplete1.cos
     End Sub
 
@@ -29,21 +27,21 @@ Public Class Form4
 
         If TxtSearchTerm.Text = "" Then Exit Sub
         TxtSearchTerm.Items.Add(TxtSearchTerm.Text)
-        Dim st As String
+        Dim history As String
         ' CreateText overwrites the file, so the whole file is read and written back with the new
         ' word added. Repeated words are stored again each time.
-        st = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\data\autocomlete1.Cob")
-        WriteTextToFile(Application.StartupPath & "\data\autocomlete1.Cob", st & vbCrLf & TxtSearchTerm.Text)
+        history = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\data\autocomlete1.Cob")
+        WriteTextToFile(Application.StartupPath & "\data\autocomlete1.Cob", history & vbCrLf & TxtSearchTerm.Text)
 
 
-        Dim co As CompareMethod
-        If ChkMatchCase.Checked Then co = CompareMethod.Binary Else co = CompareMethod.Text
+        Dim compare As CompareMethod
+        If ChkMatchCase.Checked Then compare = CompareMethod.Binary Else compare = CompareMethod.Text
 
         ' InStr is 1-based and returns 0 when there is no match, while Select is 0-based. For
         ' example, a match at the first character gives 1, which selects from 0.
-        Dim index As Integer = InStr(1, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, co)
+        Dim index As Integer = InStr(1, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, compare)
         If index = 0 Then
-            MessageBox.Show("" & TxtSearchTerm.Text.ToString & "لم يتم العثور على", "لا توجد نتيجة", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(TxtSearchTerm.Text & "لم يتم العثور على", "لا توجد نتيجة", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Exit Sub
         End If
@@ -58,12 +56,12 @@ Public Class Form4
         ' starts past it. Without this the same match would be found again. For example, selection
         ' 4 means the search starts at 6. With nothing selected the search starts at the caret.
         Dim index As Integer = FrmMain.RtbDoc.SelectionStart + If(FrmMain.RtbDoc.SelectionLength > 0, 2, 1)
-        Dim co As CompareMethod
-        If ChkMatchCase.Checked Then co = CompareMethod.Binary Else co = CompareMethod.Text
-        index = InStr(index, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, co)
+        Dim compare As CompareMethod
+        If ChkMatchCase.Checked Then compare = CompareMethod.Binary Else compare = CompareMethod.Text
+        index = InStr(index, FrmMain.RtbDoc.Text, TxtSearchTerm.Text, compare)
 
         If index = 0 Then
-            MessageBox.Show("" & TxtSearchTerm.Text.ToString & "لم يتم العثور على", "لا توجد نتيجة", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(TxtSearchTerm.Text & "لم يتم العثور على", "لا توجد نتيجة", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
 
