@@ -42,7 +42,7 @@ Module Module1
             Dim cmd = New OleDbCommand(Sql, cn)
             ' When an OleDbException occurs, the message is shown in the status bar and the
             ' function returns 0.
-            count = cmd.ExecuteScalar.ToString()
+            count = cmd.ExecuteScalar
 
             Return count
         Catch oleex As OleDbException
@@ -59,11 +59,8 @@ Module Module1
     End Function
 
     Public Sub databaseiffound()
-        Dim cc As Boolean
-        cc = My.Computer.FileSystem.FileExists(databasetrak)
-
         ' End stops the process at once, without running form closing events.
-        If cc = False Then
+        If Not My.Computer.FileSystem.FileExists(databasetrak) Then
             MsgBox("عفوا ولكن قاعدة البيانات غير موجودة في مسارها " & vbCr & databasetrak)
             End
         End If
